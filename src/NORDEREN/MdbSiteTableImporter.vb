@@ -1,0 +1,121 @@
+Option Explicit On 
+
+Imports BJ
+Imports System.Data.OleDb
+
+Namespace Global.NORDEREN
+Public Class MdbSiteTableImporter
+	Inherits NORDEREN.BJImporter
+	Private sourceDataset As DataSet
+
+	Public Sub New(ByVal _importSourceFileName As String, ByVal _originalBJDataset As BJDataset)
+		MyBase.New(_importSourceFileName, _originalBJDataset)
+		Me.connectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" _
+			& importSourceFileName
+		Me.conn = New OleDbConnection(connectionString)
+
+		Me.sourceDataset = New DataSet("SourceDataSet")
+		' Every table is read into memory once here, so later lookups see this snapshot rather
+		' than the file.
+		Me.InitializeSourceDataset()
+	End Sub
+
+	Public Overrides Function GetSourceTableNames() As ArrayList
+		Dim sourceTableNames As New ArrayList
+
+		Try
+			conn.Open()
+			' The "TABLE" type restriction excludes views and system tables.
+			Dim sourceTableNamesTable As DataTable = conn.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, New Object() {Nothing, Nothing, Nothing, "TABLE"})
+
+			For Each sourceTableNamesRow As DataRow In sourceTableNamesTable.Rows
+				sourceTableNames.Add(sourceTableNamesRow("TABLE_NAME"))
+			Next
+		Catch ex As Exception
+			MessageBox.Show(ex.Message, "MdbSiteTableImporter:GetSourceTableNames")
+		Finally
+			conn.Close()
+		End Try
+
+		Return sourceTableNames
+
+	End Function
+
+	Private Sub InitializeSourceDataset()
+		Dim selectCmd As String
+		Dim adapter As OleDbDataAdapter
+		Dim tableNames As ArrayList
+		' This must run before conn.Open below, because it opens and closes conn itself, and
+		' opening an already open connection throws.
+		tableNames = Me.GetSourceTableNames()
+
+		Try
+			conn.Open()
+			For Each tableName In tableNames
+				selectCmd = "SELECT * FROM [" & tableName & "]"
+				adapter = New OleDbDataAdapter(selectCmd, conn)
+				adapter.Fill(sourceDataset, CStr(tableName))
+			Next
+		Catch ex As Exception
+			Console.WriteLine(ex.Message)
+		Finally
+			conn.Close()
+		End Try
+	End Sub
+
+	Public Overrides Function GetDataTable(ByVal tableName As String) As DataTable
+		Return sourceDataset.Tables(tableName)
+	End Function
+
+	Public Overrides Sub ImportReplace()
+		Dim tableName As String
+
+		For Each tableName in Me.GetSourceTableNames()
+			' Clearing first leaves only the source rows, since Merge alone would keep the
+			' existing ones.
+			ClearOriginalTable(tableName)
+			CopySourceRowsToOriginalTable(tableName)
+		Next
+
+		' Marks the copied rows Unchanged instead of Added.
+		originalBJDataset.AcceptChanges()
+	End Sub
+
+	Private Sub ClearOriginalTable(ByVal tableName As Object)
+		Dim origTable As DataTable
+		' The original dataset needs a table for each source table name. Otherwise this is Nothing
+		' and Clear throws.
+		origTable = originalBJDataset.Tables.Item(tableName)
+		origTable.Rows.Clear()
+	End Sub
+
+
+	Private Sub CopySourceRowsToOriginalTable(ByVal tableName As Object)
+		Dim origTable As DataTable
+		Dim sourceTable As DataTable
+		origTable = originalBJDataset.Tables.Item(tableName)
+		sourceTable = sourceDataset.Tables.Item(tableName)
+		origTable.Merge(sourceTable)
+	End Sub
+
+	Public Overrides Sub ImportAppend()
+
+	End Sub
+
+	Public Overrides Sub ImportMerge()
+
+	End Sub
+
+	Public Overrides Function GetSourceColumnNames(ByVal tableName As String) As ArrayList
+		Dim sourceColumns As New ArrayList
+
+		For Each col As DataColumn In sourceDataset.Tables(tableName).Columns
+			sourceColumns.Add(col.ColumnName)
+		Next
+
+		Return sourceColumns
+
+	End Function
+
+End Class
+End Namespace
