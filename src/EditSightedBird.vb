@@ -19,6 +19,9 @@ Public Class EditSightedBird
 
   Private tblSightingTableAdapter As BJ.BJDataSetTableAdapters.tblSightingTableAdapter
 
+  '最近の鳥・いつもの鳥（SaveData.xmlに保存）
+  Private mySaveData As SaveData
+
 
 #Region "オープン前のセットアップ"
 
