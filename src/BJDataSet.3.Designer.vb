@@ -77,6 +77,8 @@ Partial Public Class BJDataSet
             Me.Columns.Add(Me.columnNote)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnJournalID}, true))
             Me.columnJournalID.AutoIncrement = true
+            Me.columnJournalID.AutoIncrementSeed = -1
+            Me.columnJournalID.AutoIncrementStep = -1
             Me.columnJournalID.AllowDBNull = false
             Me.columnJournalID.Unique = true
             Me.columnWeather.MaxLength = 50
@@ -347,6 +349,8 @@ Partial Public Class BJDataSet
             Me.Columns.Add(Me.columnNote)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnSightingID}, true))
             Me.columnSightingID.AutoIncrement = true
+            Me.columnSightingID.AutoIncrementSeed = -1
+            Me.columnSightingID.AutoIncrementStep = -1
             Me.columnSightingID.AllowDBNull = false
             Me.columnSightingID.Unique = true
             Me.columnNote.MaxLength = 536870910

@@ -28,6 +28,7 @@ Partial Class MainForm
         Me.TblSightingTableAdapter = New BJ.BJDataSetTableAdapters.tblSightingTableAdapter
         Me.TblSiteTableAdapter = New BJ.BJDataSetTableAdapters.tblSiteTableAdapter
         Me.MainToolStrip = New System.Windows.Forms.ToolStrip
+        Me.NewJournalToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.BirdListToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.LifeListToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.SightingToolStripButton = New System.Windows.Forms.ToolStripButton
@@ -44,12 +45,24 @@ Partial Class MainForm
         Me.WeatherColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.ParticipantsColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.NoteColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.JournalPanel = New System.Windows.Forms.Panel
+        Me.DateLabel = New System.Windows.Forms.Label
+        Me.DateTextBox = New System.Windows.Forms.TextBox
+        Me.SiteLabel = New System.Windows.Forms.Label
+        Me.SiteComboBox = New System.Windows.Forms.ComboBox
+        Me.WeatherLabel = New System.Windows.Forms.Label
+        Me.WeatherTextBox = New System.Windows.Forms.TextBox
+        Me.ParticipantsLabel = New System.Windows.Forms.Label
+        Me.ParticipantsTextBox = New System.Windows.Forms.TextBox
+        Me.NoteLabel = New System.Windows.Forms.Label
+        Me.NoteTextBox = New System.Windows.Forms.TextBox
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog
         CType(Me.BJDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TblJournalBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TblSiteBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TblJournalDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.MainToolStrip.SuspendLayout()
+        Me.JournalPanel.SuspendLayout()
         Me.SuspendLayout()
         '
         'BJDataSet
@@ -69,11 +82,17 @@ Partial Class MainForm
         '
         'MainToolStrip
         '
-        Me.MainToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BirdListToolStripButton, Me.LifeListToolStripButton, Me.SightingToolStripButton, Me.SightingTableToolStripButton, Me.ImportToolStripDropDownButton, Me.OptionToolStripButton, Me.ExitToolStripButton})
+        Me.MainToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewJournalToolStripButton, Me.BirdListToolStripButton, Me.LifeListToolStripButton, Me.SightingToolStripButton, Me.SightingTableToolStripButton, Me.ImportToolStripDropDownButton, Me.OptionToolStripButton, Me.ExitToolStripButton})
         Me.MainToolStrip.Location = New System.Drawing.Point(0, 0)
         Me.MainToolStrip.Name = "MainToolStrip"
         Me.MainToolStrip.Size = New System.Drawing.Size(704, 25)
         Me.MainToolStrip.TabIndex = 0
+        '
+        'NewJournalToolStripButton
+        '
+        Me.NewJournalToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.NewJournalToolStripButton.Name = "NewJournalToolStripButton"
+        Me.NewJournalToolStripButton.Text = "新しい日誌"
         '
         'BirdListToolStripButton
         '
@@ -135,14 +154,18 @@ Partial Class MainForm
         '
         'TblJournalDataGridView
         '
+        Me.TblJournalDataGridView.AllowUserToAddRows = False
+        Me.TblJournalDataGridView.AllowUserToDeleteRows = False
         Me.TblJournalDataGridView.AutoGenerateColumns = False
         Me.TblJournalDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DateColumn, Me.SiteIDColumn, Me.WeatherColumn, Me.ParticipantsColumn, Me.NoteColumn})
         Me.TblJournalDataGridView.DataSource = Me.TblJournalBindingSource
         Me.TblJournalDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TblJournalDataGridView.Location = New System.Drawing.Point(0, 25)
         Me.TblJournalDataGridView.Name = "TblJournalDataGridView"
+        Me.TblJournalDataGridView.ReadOnly = True
         Me.TblJournalDataGridView.RowTemplate.Height = 21
-        Me.TblJournalDataGridView.Size = New System.Drawing.Size(704, 421)
+        Me.TblJournalDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.TblJournalDataGridView.Size = New System.Drawing.Size(704, 301)
         Me.TblJournalDataGridView.TabIndex = 1
         '
         'DateColumn
@@ -180,12 +203,113 @@ Partial Class MainForm
         Me.NoteColumn.HeaderText = "ノート"
         Me.NoteColumn.Name = "NoteColumn"
         '
+        'JournalPanel
+        '
+        Me.JournalPanel.Controls.Add(Me.DateLabel)
+        Me.JournalPanel.Controls.Add(Me.DateTextBox)
+        Me.JournalPanel.Controls.Add(Me.SiteLabel)
+        Me.JournalPanel.Controls.Add(Me.SiteComboBox)
+        Me.JournalPanel.Controls.Add(Me.WeatherLabel)
+        Me.JournalPanel.Controls.Add(Me.WeatherTextBox)
+        Me.JournalPanel.Controls.Add(Me.ParticipantsLabel)
+        Me.JournalPanel.Controls.Add(Me.ParticipantsTextBox)
+        Me.JournalPanel.Controls.Add(Me.NoteLabel)
+        Me.JournalPanel.Controls.Add(Me.NoteTextBox)
+        Me.JournalPanel.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.JournalPanel.Location = New System.Drawing.Point(0, 326)
+        Me.JournalPanel.Name = "JournalPanel"
+        Me.JournalPanel.Size = New System.Drawing.Size(704, 120)
+        Me.JournalPanel.TabIndex = 2
+        '
+        'DateLabel
+        '
+        Me.DateLabel.AutoSize = True
+        Me.DateLabel.Location = New System.Drawing.Point(12, 15)
+        Me.DateLabel.Name = "DateLabel"
+        Me.DateLabel.Text = "日付"
+        '
+        'DateTextBox
+        '
+        Me.DateTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblJournalBindingSource, "Date", True))
+        Me.DateTextBox.Location = New System.Drawing.Point(70, 12)
+        Me.DateTextBox.Name = "DateTextBox"
+        Me.DateTextBox.Size = New System.Drawing.Size(120, 19)
+        Me.DateTextBox.TabIndex = 0
+        '
+        'SiteLabel
+        '
+        Me.SiteLabel.AutoSize = True
+        Me.SiteLabel.Location = New System.Drawing.Point(210, 15)
+        Me.SiteLabel.Name = "SiteLabel"
+        Me.SiteLabel.Text = "探鳥地"
+        '
+        'SiteComboBox
+        '
+        Me.SiteComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.TblJournalBindingSource, "SiteID", True))
+        Me.SiteComboBox.DataSource = Me.TblSiteBindingSource
+        Me.SiteComboBox.DisplayMember = "SiteName"
+        Me.SiteComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.SiteComboBox.Location = New System.Drawing.Point(260, 12)
+        Me.SiteComboBox.Name = "SiteComboBox"
+        Me.SiteComboBox.Size = New System.Drawing.Size(200, 20)
+        Me.SiteComboBox.TabIndex = 1
+        Me.SiteComboBox.ValueMember = "SiteID"
+        '
+        'WeatherLabel
+        '
+        Me.WeatherLabel.AutoSize = True
+        Me.WeatherLabel.Location = New System.Drawing.Point(480, 15)
+        Me.WeatherLabel.Name = "WeatherLabel"
+        Me.WeatherLabel.Text = "天気"
+        '
+        'WeatherTextBox
+        '
+        Me.WeatherTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblJournalBindingSource, "Weather", True))
+        Me.WeatherTextBox.Location = New System.Drawing.Point(530, 12)
+        Me.WeatherTextBox.MaxLength = 50
+        Me.WeatherTextBox.Name = "WeatherTextBox"
+        Me.WeatherTextBox.Size = New System.Drawing.Size(160, 19)
+        Me.WeatherTextBox.TabIndex = 2
+        '
+        'ParticipantsLabel
+        '
+        Me.ParticipantsLabel.AutoSize = True
+        Me.ParticipantsLabel.Location = New System.Drawing.Point(12, 45)
+        Me.ParticipantsLabel.Name = "ParticipantsLabel"
+        Me.ParticipantsLabel.Text = "参加者"
+        '
+        'ParticipantsTextBox
+        '
+        Me.ParticipantsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblJournalBindingSource, "Participants", True))
+        Me.ParticipantsTextBox.Location = New System.Drawing.Point(70, 42)
+        Me.ParticipantsTextBox.MaxLength = 50
+        Me.ParticipantsTextBox.Name = "ParticipantsTextBox"
+        Me.ParticipantsTextBox.Size = New System.Drawing.Size(620, 19)
+        Me.ParticipantsTextBox.TabIndex = 3
+        '
+        'NoteLabel
+        '
+        Me.NoteLabel.AutoSize = True
+        Me.NoteLabel.Location = New System.Drawing.Point(12, 75)
+        Me.NoteLabel.Name = "NoteLabel"
+        Me.NoteLabel.Text = "ノート"
+        '
+        'NoteTextBox
+        '
+        Me.NoteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblJournalBindingSource, "Note", True))
+        Me.NoteTextBox.Location = New System.Drawing.Point(70, 72)
+        Me.NoteTextBox.Multiline = True
+        Me.NoteTextBox.Name = "NoteTextBox"
+        Me.NoteTextBox.Size = New System.Drawing.Size(620, 40)
+        Me.NoteTextBox.TabIndex = 4
+        '
         'MainForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(704, 446)
         Me.Controls.Add(Me.TblJournalDataGridView)
+        Me.Controls.Add(Me.JournalPanel)
         Me.Controls.Add(Me.MainToolStrip)
         Me.Name = "MainForm"
         Me.Text = "Birding Journal"
@@ -195,6 +319,8 @@ Partial Class MainForm
         CType(Me.TblJournalDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         Me.MainToolStrip.ResumeLayout(False)
         Me.MainToolStrip.PerformLayout()
+        Me.JournalPanel.ResumeLayout(False)
+        Me.JournalPanel.PerformLayout()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -207,6 +333,7 @@ Partial Class MainForm
     Friend WithEvents TblSightingTableAdapter As BJ.BJDataSetTableAdapters.tblSightingTableAdapter
     Friend WithEvents TblSiteTableAdapter As BJ.BJDataSetTableAdapters.tblSiteTableAdapter
     Friend WithEvents MainToolStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents NewJournalToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents BirdListToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents LifeListToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents SightingToolStripButton As System.Windows.Forms.ToolStripButton
@@ -223,5 +350,16 @@ Partial Class MainForm
     Friend WithEvents WeatherColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ParticipantsColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents NoteColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents JournalPanel As System.Windows.Forms.Panel
+    Friend WithEvents DateLabel As System.Windows.Forms.Label
+    Friend WithEvents DateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SiteLabel As System.Windows.Forms.Label
+    Friend WithEvents SiteComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents WeatherLabel As System.Windows.Forms.Label
+    Friend WithEvents WeatherTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ParticipantsLabel As System.Windows.Forms.Label
+    Friend WithEvents ParticipantsTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents NoteLabel As System.Windows.Forms.Label
+    Friend WithEvents NoteTextBox As System.Windows.Forms.TextBox
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
 End Class

@@ -15,6 +15,8 @@ Public Class MainForm
 
     '日誌の保存
     Private Sub SaveJournals()
+        ' Leaving the box being edited writes its text into the journal, as Validate does.
+        Me.TblJournalDataGridView.Focus()
         Me.Validate()
         Me.TblJournalBindingSource.EndEdit()
         Me.TblJournalTableAdapter.Update(Me.BJDataSet.tblJournal)
@@ -34,6 +36,11 @@ Public Class MainForm
 
     Private Sub MainForm_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         SaveJournals()
+    End Sub
+
+    Private Sub NewJournalToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewJournalToolStripButton.Click
+        Me.TblJournalBindingSource.AddNew()
+        Me.DateTextBox.Focus()
     End Sub
 
     Private Sub ExitToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripButton.Click
@@ -60,7 +67,7 @@ Public Class MainForm
     End Sub
 
     '選択された日誌の確認種の記録
-    Private Sub SightingToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SightingToolStripButton.Click, TblJournalDataGridView.RowHeaderMouseDoubleClick
+    Private Sub SightingToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SightingToolStripButton.Click, TblJournalDataGridView.CellDoubleClick
         Dim journal As DataRowView = CType(TblJournalBindingSource.Current, DataRowView)
         If journal Is Nothing Then
             MessageBox.Show("日誌が選択されていません", "確認種の記録")
