@@ -77,9 +77,9 @@ Public Class EditBirdForm
         FirstCheckDate3TextBox.DataBindings.Add(New Binding("Text", DataView, "FirstCheckDate3", True))
         FirstCheckDate2TextBox.DataBindings.Add(New Binding("Text", DataView, "FirstCheckDate2", True))
         FirstCheckDate1TextBox.DataBindings.Add(New Binding("Text", DataView, "FirstCheckDate1", True))
-        Check3CheckBox.DataBindings.Add(New Binding("CheckState", DataView, "Check3", True))
-        Check2CheckBox.DataBindings.Add(New Binding("CheckState", DataView, "Check2", True))
-        Check1CheckBox.DataBindings.Add(New Binding("CheckState", DataView, "Check1", True))
+        Check3CheckBox.DataBindings.Add(New Binding("Checked", DataView, "Check3", True))
+        Check2CheckBox.DataBindings.Add(New Binding("Checked", DataView, "Check2", True))
+        Check1CheckBox.DataBindings.Add(New Binding("Checked", DataView, "Check1", True))
         NoteTextBox.DataBindings.Add(New Binding("Text", DataView, "Note", True))
 
         'ソートメニュー

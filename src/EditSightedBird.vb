@@ -22,6 +22,10 @@ Public Class EditSightedBird
   '最近の鳥・いつもの鳥（SaveData.xmlに保存）
   Private mySaveData As SaveData
 
+  '確認種リストの鳥のアイコン（キーは目ごとの絵の名前）
+  Private BirdImageList As New ImageList
+  Private speciesClassification As SpeciesClassification
+
 
 #Region "オープン前のセットアップ"
 
@@ -129,6 +133,13 @@ Public Class EditSightedBird
 
     Dim text As String = "確認種記録の編集 - " & JournalID.ToString & " " & curSiteName
     Me.Text = text
+
+    '鳥のアイコン（絵はまだないので空白の画像）
+    speciesClassification = New SpeciesClassification(BJDataSet)
+    For Each key As String In New String() {"ABI", "AMATSUBAME", "KAITSUBURI", "GANKAMO", "KIJI", "KITSUTSUKI", "KOUNOTORI", "SUZUME", "CHIDORI", _
+                                            "TSURU", "HATO", "FUKUROU", "BUPPOUSOU", "PELICAN", "HOTOTOGISU", "MIZUNAGIDORI", "YOTAKA", "WASHITAKA", "WHITE"}
+      BirdImageList.Images.Add(key, New Bitmap(16, 16))
+    Next
 
     'ListView部分のセットアップ
     FillListView()
@@ -444,6 +455,8 @@ Public Class EditSightedBird
 
     'まず、クリア
     ListView1.Items.Clear()
+    ' Icons show only while the ShowBirdPicture option is on.
+    ListView1.SmallImageList = If(My.Settings.ShowBirdPicture, BirdImageList, Nothing)
 
     Dim BirdName As String
     Dim Names As String
@@ -496,6 +509,9 @@ Public Class EditSightedBird
 
       item.SubItems.Add(Names)
       item.Tag = rowData("SightingID")
+      If My.Settings.ShowBirdPicture Then
+        item.ImageIndex = speciesClassification.GetBirdImageIndex(sightingBirdCID, BirdImageList)
+      End If
 
       Dim sDateTime As DateTime
 

@@ -57,6 +57,7 @@ Partial Class EditSightingTableForm
         Me.TblSightingDataGridView.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.TblSightingDataGridView.AllowUserToAddRows = False
         Me.TblSightingDataGridView.AutoGenerateColumns = False
         Me.TblSightingDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.SightingID, Me.JournalID, Me.BirdID, Me.HowMany, Me.DateTimeSighted, Me.Note})
         Me.TblSightingDataGridView.DataSource = Me.TblSightingBindingSource

@@ -20,6 +20,7 @@ Public Class LifeListForm
     ''' </summary>
     Public Sub InitializeLifeListForm()
         '　それぞれの鳥類が確認されている回数を初期化する
+        AddHandler CType(DataView, Global.System.Data.DataView).ListChanged, AddressOf DataView_ListChanged
         TblBirdBindingSource.DataSource = DataView
         With DataView
             .Table = BJDataSet.tblBird
@@ -346,8 +347,9 @@ Public Class LifeListForm
         HistoryForm.Dispose()
     End Sub
     Private Sub TblBirdDataGridView_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TblBirdDataGridView.SelectionChanged
-        ' With no rows there is no current row to read, so the label is cleared instead.
-        If TblBirdDataGridView.Rows.Count = 0 Then
+        ' Without a current row (no rows, or while the grid binds) there is nothing to read, so
+        ' the label is cleared instead.
+        If TblBirdDataGridView.CurrentRow Is Nothing Then
             Label4.Text = ""
             Exit Sub
         End If

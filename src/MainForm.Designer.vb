@@ -41,7 +41,6 @@ Partial Class MainForm
         Me.ExitToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.TblJournalDataGridView = New System.Windows.Forms.DataGridView
         Me.DateColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
-        Me.SiteIDColumn = New System.Windows.Forms.DataGridViewComboBoxColumn
         Me.WeatherColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.ParticipantsColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.NoteColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -157,7 +156,7 @@ Partial Class MainForm
         Me.TblJournalDataGridView.AllowUserToAddRows = False
         Me.TblJournalDataGridView.AllowUserToDeleteRows = False
         Me.TblJournalDataGridView.AutoGenerateColumns = False
-        Me.TblJournalDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DateColumn, Me.SiteIDColumn, Me.WeatherColumn, Me.ParticipantsColumn, Me.NoteColumn})
+        Me.TblJournalDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DateColumn, Me.WeatherColumn, Me.ParticipantsColumn, Me.NoteColumn})
         Me.TblJournalDataGridView.DataSource = Me.TblJournalBindingSource
         Me.TblJournalDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TblJournalDataGridView.Location = New System.Drawing.Point(0, 25)
@@ -173,16 +172,6 @@ Partial Class MainForm
         Me.DateColumn.DataPropertyName = "Date"
         Me.DateColumn.HeaderText = "日付"
         Me.DateColumn.Name = "DateColumn"
-        '
-        'SiteIDColumn
-        '
-        Me.SiteIDColumn.DataPropertyName = "SiteID"
-        Me.SiteIDColumn.DataSource = Me.TblSiteBindingSource
-        Me.SiteIDColumn.DisplayMember = "SiteName"
-        Me.SiteIDColumn.HeaderText = "探鳥地"
-        Me.SiteIDColumn.Name = "SiteIDColumn"
-        Me.SiteIDColumn.ValueMember = "SiteID"
-        Me.SiteIDColumn.Width = 160
         '
         'WeatherColumn
         '
@@ -346,7 +335,6 @@ Partial Class MainForm
     Friend WithEvents ExitToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents TblJournalDataGridView As System.Windows.Forms.DataGridView
     Friend WithEvents DateColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents SiteIDColumn As System.Windows.Forms.DataGridViewComboBoxColumn
     Friend WithEvents WeatherColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ParticipantsColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents NoteColumn As System.Windows.Forms.DataGridViewTextBoxColumn

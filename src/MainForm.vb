@@ -53,7 +53,6 @@ Public Class MainForm
         If f.ShowDialog() = DialogResult.OK Then
             TblBirdTableAdapter.Update(BJDataSet.tblBird)
         End If
-        f.Dispose()
     End Sub
 
     Private Sub LifeListToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LifeListToolStripButton.Click
@@ -63,7 +62,6 @@ Public Class MainForm
         If f.ShowDialog() = DialogResult.OK Then
             TblBirdTableAdapter.Update(BJDataSet.tblBird)
         End If
-        f.Dispose()
     End Sub
 
     '選択された日誌の確認種の記録
@@ -86,21 +84,18 @@ Public Class MainForm
             TblBirdTableAdapter.Update(BJDataSet.tblBird)
             TblSightingTableAdapter.Update(BJDataSet.tblSighting)
         End If
-        f.Dispose()
     End Sub
 
     ' EditSightingTableForm saves on its own, so the sightings are read again afterwards.
     Private Sub SightingTableToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SightingTableToolStripButton.Click
         Dim f As New EditSightingTableForm
         f.ShowDialog()
-        f.Dispose()
         TblSightingTableAdapter.Fill(BJDataSet.tblSighting)
     End Sub
 
     Private Sub OptionToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionToolStripButton.Click
         Dim f As New OptionsForm
         f.ShowDialog()
-        f.Dispose()
     End Sub
 
     '別のデータベースファイルから探鳥地をインポート

@@ -140,7 +140,14 @@ Namespace Global.System.Data.OleDb
             Return inner.Fill(dataTable)
         End Function
 
+        ''' <summary>
+        ''' Jet's integers are 32 bits wide: the columns that SQLite reads as Int64 are filled as
+        ''' Int32, as Jet gives them.
+        ''' </summary>
         Public Function Fill(ByVal dataSet As DataSet, ByVal srcTable As String) As Integer
+            For Each column As DataColumn In inner.FillSchema(dataSet, SchemaType.Source, srcTable)(0).Columns
+                If column.DataType Is GetType(Long) Then column.DataType = GetType(Integer)
+            Next
             Return inner.Fill(dataSet, srcTable)
         End Function
 

@@ -99,11 +99,43 @@ Public Class MdbSiteTableImporter
 	End Sub
 
 	Public Overrides Sub ImportAppend()
+		Dim tableName As String
 
+		For Each tableName in Me.GetSourceTableNames()
+			AppendSourceRowsToOriginalTable(tableName)
+		Next
+
+		originalBJDataset.AcceptChanges()
+	End Sub
+
+	' Each source row becomes a new row beside the existing ones; its key is left out, so the
+	' table numbers it anew.
+	Private Sub AppendSourceRowsToOriginalTable(ByVal tableName As Object)
+		Dim origTable As DataTable
+		Dim newRow As DataRow
+		origTable = originalBJDataset.Tables.Item(tableName)
+
+		For Each sourceRow As DataRow In sourceDataset.Tables.Item(tableName).Rows
+			newRow = origTable.NewRow()
+			For Each sourceColumn As DataColumn In sourceRow.Table.Columns
+				If origTable.Columns.Contains(sourceColumn.ColumnName) AndAlso _
+				   sourceColumn.ColumnName <> origTable.PrimaryKey(0).ColumnName Then
+					newRow(sourceColumn.ColumnName) = sourceRow(sourceColumn)
+				End If
+			Next
+			origTable.Rows.Add(newRow)
+		Next
 	End Sub
 
 	Public Overrides Sub ImportMerge()
+		Dim tableName As String
 
+		' Merge matches rows by key: source rows replace or add, and rows the source lacks stay.
+		For Each tableName in Me.GetSourceTableNames()
+			CopySourceRowsToOriginalTable(tableName)
+		Next
+
+		originalBJDataset.AcceptChanges()
 	End Sub
 
 	Public Overrides Function GetSourceColumnNames(ByVal tableName As String) As ArrayList
