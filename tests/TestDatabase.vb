@@ -22,6 +22,15 @@ Public Class TestDatabase
                 "(-1, 'n/a', 'n/a', 'n/a', 7, 'American Robin', 'PASSERIFORMES', 'Turdus migratorius', 1, 1, 0)")
     End Sub
 
+    ''' <summary>Another database file beside BJ.mdb that holds tblSite alone, with rows.</summary>
+    Public Function MakeSiteFile(ByVal sitesSql As String) As String
+        Dim source As New TestDatabase
+        source.Execute("DROP TABLE tblBird; DROP TABLE tblJournal; DROP TABLE tblSighting; DELETE FROM tblSite; " & sitesSql)
+        AppDomain.CurrentDomain.SetData("DataDirectory", Folder)
+        Environment.CurrentDirectory = Folder
+        Return Path.Combine(source.Folder, "BJ.mdb")
+    End Function
+
     Public Function Execute(ByVal sql As String, ByVal ParamArray values() As Object) As Object
         Using connection As New SqliteConnection("Data Source=" & Path.Combine(Folder, "BJ.mdb"))
             connection.Open()
