@@ -111,6 +111,8 @@ Public Class MainForm
         Else
             importer.ImportMerge()
         End If
+        ' The journal boxes read the sites again.
+        TblJournalBindingSource.ResetBindings(False)
     End Sub
 
 End Class
