@@ -3,9 +3,6 @@ Option Explicit On
 
 Namespace My
 
-    'メモ: このファイルは自動生成されました。直接変更しないでください。変更を行うには、
-    ' プロジェクト デザイナを使用してください ([プロパティ] に移動するか、ソリューション エクスプローラで
-    ' My Project ノードをダブルクリックします)。
     Partial Friend Class MyApplication
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
