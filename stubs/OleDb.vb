@@ -22,12 +22,6 @@ Namespace Global.System.Data.OleDb
             Inner = New SqliteConnection("Data Source=" & fileName.Replace("\", "/").Replace("//", "/"))
         End Sub
 
-        Public ReadOnly Property State() As ConnectionState
-            Get
-                Return Inner.State
-            End Get
-        End Property
-
         Public Sub Open()
             Inner.Open()
         End Sub
