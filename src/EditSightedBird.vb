@@ -116,6 +116,8 @@ Public Class EditSightedBird
         mySaveData = CType(serializer.Deserialize(fs), SaveData)
         '閉じる
         fs.Close()
+        ' The number of recent birds may have been set in the main window's options since.
+        mySaveData.InitializeNumOfRecentBirds(My.Settings.numOfRecentBirds)
           FillRecentBirdListView()
         Else
           mySaveData = New SaveData

@@ -11,15 +11,37 @@ Public Class MainForm
         Me.TblJournalTableAdapter.Fill(Me.BJDataSet.tblJournal)
         Me.TblSightingTableAdapter.Fill(Me.BJDataSet.tblSighting)
         AddHandler Me.TblJournalTableAdapter.OleDbAdapter.RowUpdated, AddressOf HandleJournalUpdated
+        StoreEmptyTextAsNull(Me)
+    End Sub
+
+    ''' <summary>
+    ''' Under Mono a bound box left empty is stored as '' (a date as 0001-01-01). Each Text binding
+    ''' within parent stores it as NULL, as the binding does on Windows.
+    ''' </summary>
+    Private Shared Sub StoreEmptyTextAsNull(ByVal parent As Control)
+        For Each child As Control In parent.Controls
+            For Each textBinding As Binding In child.DataBindings
+                If textBinding.PropertyName = "Text" Then AddHandler textBinding.Parse, AddressOf ParseEmptyAsNull
+            Next
+            StoreEmptyTextAsNull(child)
+        Next
+    End Sub
+
+    Private Shared Sub ParseEmptyAsNull(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If "".Equals(e.Value) Then e.Value = DBNull.Value
     End Sub
 
     '日誌の保存
     Private Sub SaveJournals()
+        EndJournalEdit()
+        Me.TblJournalTableAdapter.Update(Me.BJDataSet.tblJournal)
+    End Sub
+
+    Private Sub EndJournalEdit()
         ' Leaving the box being edited writes its text into the journal, as Validate does.
         Me.TblJournalDataGridView.Focus()
         Me.Validate()
         Me.TblJournalBindingSource.EndEdit()
-        Me.TblJournalTableAdapter.Update(Me.BJDataSet.tblJournal)
     End Sub
 
     ''' <summary>
@@ -39,7 +61,9 @@ Public Class MainForm
     End Sub
 
     Private Sub NewJournalToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewJournalToolStripButton.Click
-        Me.TblJournalBindingSource.AddNew()
+        EndJournalEdit()
+        ' Under Mono, AddNew leaves Position on the old journal once rows exist.
+        Me.TblJournalBindingSource.Position = Me.TblJournalBindingSource.IndexOf(Me.TblJournalBindingSource.AddNew())
         Me.DateTextBox.Focus()
     End Sub
 
@@ -50,8 +74,13 @@ Public Class MainForm
     Private Sub BirdListToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BirdListToolStripButton.Click
         Dim f As New EditBirdForm
         f.InitBirdForm(BJDataSet)
+        StoreEmptyTextAsNull(f)
         If f.ShowDialog() = DialogResult.OK Then
             TblBirdTableAdapter.Update(BJDataSet.tblBird)
+        Else
+            ' Under Mono the box with focus is written back as the window closes, after its own
+            ' RejectChanges.
+            BJDataSet.tblBird.RejectChanges()
         End If
     End Sub
 
@@ -61,6 +90,9 @@ Public Class MainForm
         f.InitializeLifeListForm()
         If f.ShowDialog() = DialogResult.OK Then
             TblBirdTableAdapter.Update(BJDataSet.tblBird)
+        Else
+            ' LifeListForm's own cancel only closes.
+            BJDataSet.tblBird.RejectChanges()
         End If
     End Sub
 
@@ -101,6 +133,7 @@ Public Class MainForm
     '別のデータベースファイルから探鳥地をインポート
     Private Sub ImportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportAppendToolStripMenuItem.Click, ImportReplaceToolStripMenuItem.Click, ImportMergeToolStripMenuItem.Click
         OpenFileDialog1.Filter = "データベース|*.mdb|全てのファイル|*.*"
+        EndJournalEdit()
         If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then Exit Sub
 
         Dim importer As New NORDEREN.MdbSiteTableImporter(OpenFileDialog1.FileName, BJDataSet)

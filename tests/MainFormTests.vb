@@ -13,7 +13,7 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
-    Public Sub ANewJournalIsSavedAndKeepsTheKeyThatBJmdbGaveIt()
+    Public Sub NewJournalsAreSavedBesideTheStoredOneWithTheirKeysAndEmptyBoxesAsNull()
         Dim db As New TestDatabase
         Dim main As MainForm = db.OpenMainForm()
 
@@ -24,11 +24,15 @@ Public Class MainFormTests
         main.SiteComboBox.SelectedValue = 2
         main.WeatherTextBox.Focus()
         main.WeatherTextBox.Text = "雨"
+        main.NewJournalToolStripButton.PerformClick()
+        main.ParticipantsTextBox.Focus()
         main.ExitToolStripButton.PerformClick()
 
-        Dim storedID As Integer = CInt(db.Execute("SELECT JournalID FROM tblJournal WHERE Weather = '雨' AND SiteID = 2"))
+        Assert.Equal("2026-12-01 00:00:00 晴れ", db.Execute("SELECT [Date] || ' ' || Weather FROM tblJournal WHERE JournalID = 1"))
+        Dim storedID As Integer = CInt(db.Execute("SELECT JournalID FROM tblJournal WHERE Weather = '雨' AND SiteID = 2 AND Participants IS NULL"))
         Assert.Equal(New Date(2026, 12, 10), CDate(db.Execute("SELECT [Date] FROM tblJournal WHERE JournalID = ?", storedID)))
         Assert.Equal("雨", main.BJDataSet.tblJournal.FindByJournalID(storedID).Weather)
+        Assert.Equal(1, CInt(db.Execute("SELECT COUNT(*) FROM tblJournal WHERE [Date] IS NULL AND Weather IS NULL")))
     End Sub
 
 End Class
