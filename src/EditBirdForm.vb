@@ -106,10 +106,16 @@ Public Class EditBirdForm
     Private Sub EndEditButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EndEditButton.Click
 
         ' Validate raises Validating on the focused control. The form closes whether or not it
-        ' passes.
-        If Me.Validate() Then
-            tblBirdBindingSource.EndEdit()
-        Else
+        ' passes. Under Mono it always passes, and EndEdit refuses an over-long text instead: the
+        ' bird's edit is then cancelled, as a failed validation leaves it.
+        Dim validated As Boolean = Me.Validate()
+        Try
+            If validated Then tblBirdBindingSource.EndEdit()
+        Catch ex As ArgumentException
+            BindingContext(DataView).CancelCurrentEdit()
+            validated = False
+        End Try
+        If Not validated Then
             MessageBox.Show(Me, "検証エラーが発生しました。", "保存", _
                 MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End If
@@ -142,6 +148,9 @@ Public Class EditBirdForm
                 ' It matches Yomi in Japanese mode, USName in US mode, and either one otherwise.
                 Case "a", "b", "c", "d", "e", "f", "g", "h", "i", "j", "k", "l", "m", "n", "o", "p", "q", "r", "s", "t", "u", "v", "w", "x", "y", "z", " ", "-"
                     InputName = InputName & e.KeyChar
+                    ' Under Mono the position stays past the end of a list that shrinks, so the
+                    ' first bird is selected before each filter that can shrink it.
+                    BindingContext(DataView).Position = 0
                     If JPBirdsToolStripMenuItem.Checked Then
                         DataView.RowFilter = "Yomi LIKE '" & InputName & "%'"
                     ElseIf USBirdsToolStripMenuItem.Checked Then
@@ -395,11 +404,13 @@ AFTER_LOADING_IMAGE:
     Private Sub ShowJPBirds()
         ' Birds with no Japanese entry carry the literal "n/a" in JPName; ShowUSBirds uses the
         ' same marker in USName.
+        BindingContext(DataView).Position = 0
         DataView.RowFilter = "JPName <> 'n/a'"
         SortByName()
     End Sub
 
     Private Sub ShowUSBirds()
+        BindingContext(DataView).Position = 0
         DataView.RowFilter = "USName <> 'n/a'"
         SortByName()
     End Sub

@@ -1,4 +1,5 @@
 Imports System.Reflection
+Imports System.Runtime.ExceptionServices
 
 ''' <summary>
 ''' Plays the user's part: answers the modal windows that BJ opens, and raises the events that
@@ -9,19 +10,30 @@ Public Module Dialogs
     ''' <summary>
     ''' Runs action; the first modal window that it opens (a MessageBox, a file dialog or one of
     ''' BJ's own) is handed to fill, then closed with result. Returns that window, or Nothing.
+    ''' What fill throws is thrown again once action returns.
     ''' </summary>
     Public Function Answer(ByVal action As Action, ByVal result As DialogResult, Optional ByVal fill As Action(Of Form) = Nothing) As Form
         Dim answered As Form = Nothing
-        Dim seen As Integer = Application.OpenForms.Count
+        Dim failure As Exception = Nothing
+        Dim seen As New List(Of Form)
+        For Each open As Form In Application.OpenForms
+            seen.Add(open)
+        Next
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
-                                   If answered IsNot Nothing OrElse Application.OpenForms.Count <= seen Then Exit Sub
-                                   Dim dialog As Form = Application.OpenForms(Application.OpenForms.Count - 1)
-                                   If Not dialog.Visible Then Exit Sub
-                                   answered = dialog
+                                   If answered IsNot Nothing Then Exit Sub
+                                   ' A window shown with an owner need not be the last of OpenForms.
+                                   For Each open As Form In Application.OpenForms
+                                       If open.Visible AndAlso Not seen.Contains(open) Then answered = open
+                                   Next
+                                   If answered Is Nothing Then Exit Sub
                                    timer.Stop()
-                                   If fill IsNot Nothing Then fill(dialog)
-                                   dialog.DialogResult = result
+                                   Try
+                                       If fill IsNot Nothing Then fill(answered)
+                                   Catch ex As Exception
+                                       failure = ex
+                                   End Try
+                                   answered.DialogResult = result
                                End Sub
         timer.Start()
         Try
@@ -29,6 +41,7 @@ Public Module Dialogs
         Finally
             timer.Stop()
         End Try
+        If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
         Return answered
     End Function
 

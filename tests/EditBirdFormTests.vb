@@ -31,7 +31,12 @@ Public Class EditBirdFormTests
         f.BothBirdsToolStripMenuItem.PerformClick()
         Assert.Equal(3, f.TblBirdDataGridView.Rows.Count)
 
+        ' The list shrinks below the selected bird.
+        f.TblBirdDataGridView.CurrentCell = f.TblBirdDataGridView.Rows(2).Cells(0)
         f.JPBirdsToolStripMenuItem.PerformClick()
+        Assert.Equal("スズメ/n/a, マガモ/Mallard", Names(f.TblBirdDataGridView))
+        f.TblBirdDataGridView.CurrentCell = f.TblBirdDataGridView.Rows(1).Cells(0)
+        Assert.Equal("マガモ", f.JPNameTextBox.Text)
         f.TblBirdDataGridView.Focus()
         Dialogs.Type(f, "m"c)
         Dialogs.Type(f, "A"c)
@@ -41,18 +46,28 @@ Public Class EditBirdFormTests
     End Sub
 
     <Fact>
-    Public Sub RefusesAFieldOfMoreThanFiftyCharacters()
+    Public Sub RefusesAFieldOfMoreThanFiftyCharactersAndDoesNotStoreIt()
         Dim db As New TestDatabase
-        Dim f As EditBirdForm = OpenBirdForm(db.OpenMainForm())
-        Dim e As New System.ComponentModel.CancelEventArgs
+        Dim main As MainForm = db.OpenMainForm()
+        Dim messages As New List(Of String)
 
-        f.HabitatTextBox.Text = New String("林"c, 50)
-        Assert.Null(Dialogs.Answer(Sub() Dialogs.Raise(f.HabitatTextBox, "OnValidating", e), DialogResult.OK))
+        Dialogs.Answer(Sub() main.BirdListToolStripButton.PerformClick(), DialogResult.Cancel, _
+                       Sub(dialog)
+                           Dim f = CType(dialog, EditBirdForm)
+                           Dim e As New System.ComponentModel.CancelEventArgs
+                           f.HabitatTextBox.Text = New String("林"c, 50)
+                           messages.Add(If(Dialogs.Answer(Sub() Dialogs.Raise(f.HabitatTextBox, "OnValidating", e), DialogResult.OK)?.Text, "none"))
+                           ' Checked on leaving any field: the note box names the habitat's excess too.
+                           f.HabitatTextBox.Text = New String("林"c, 51)
+                           messages.Add(Dialogs.Answer(Sub() Dialogs.Raise(f.NoteTextBox, "OnValidating", e), DialogResult.OK).Text)
+                           f.HabitatTextBox.Focus()
+                           messages.Add(Dialogs.Answer(Sub() f.EndEditButton.Focus(), DialogResult.OK).Text)
+                           messages.Add(Dialogs.Answer(Sub() f.EndEditButton.PerformClick(), DialogResult.OK).Text)
+                       End Sub)
 
-        ' Checked on leaving any field: the note box names the habitat's excess too.
-        f.HabitatTextBox.Text = New String("林"c, 51)
-        Dim message As Form = Dialogs.Answer(Sub() Dialogs.Raise(f.NoteTextBox, "OnValidating", e), DialogResult.OK)
-        Assert.Equal("入力値検証エラー", message.Text)
+        Assert.Equal({"none", "入力値検証エラー", "入力値検証エラー", "保存"}, messages)
+        Assert.Equal(0, CInt(db.Execute("SELECT COUNT(*) FROM tblBird WHERE Habitat IS NOT NULL")))
+        Assert.False(main.BJDataSet.HasChanges)
     End Sub
 
     <Fact>
@@ -69,16 +84,21 @@ Public Class EditBirdFormTests
                            f.EndEditButton.PerformClick()
                        End Sub)
         Assert.Equal("水辺", db.Execute("SELECT Habitat FROM tblBird WHERE JPName = 'スズメ'"))
+        ' Empty fields stay NULL.
+        Assert.Equal(1, CInt(db.Execute("SELECT COUNT(*) FROM tblBird WHERE JPName = 'スズメ' AND Width IS NULL AND FirstCheckDate1 IS NULL")))
 
         Dialogs.Answer(Sub() main.BirdListToolStripButton.PerformClick(), DialogResult.Cancel, _
                        Sub(dialog)
                            Dim f = CType(dialog, EditBirdForm)
                            f.HabitatTextBox.Focus()
                            f.HabitatTextBox.Text = "森"
-                           f.CancelEditButton.Focus()
+                           f.TblBirdDataGridView.CurrentCell = f.TblBirdDataGridView.Rows(1).Cells(0)
+                           f.HabitatTextBox.Focus()
+                           f.HabitatTextBox.Text = "森"
                            f.CancelEditButton.PerformClick()
                        End Sub)
         Assert.Equal("水辺", main.BJDataSet.tblBird(0).Habitat)
+        Assert.True(main.BJDataSet.tblBird(1).IsHabitatNull)
         Assert.Equal("水辺", db.Execute("SELECT Habitat FROM tblBird WHERE JPName = 'スズメ'"))
     End Sub
 
