@@ -42,6 +42,9 @@ Public Class EditEverydayBirdsForm
             ' A ListViewItem can belong to only one ListView, so a copy is added; adding the
             ' original would fail while it is still in ListView1.
             ListItemWork = DirectCast(ListItem.Clone, ListViewItem)
+            ' Under Mono the copy stays selected, and adding a selected item fails once the list
+            ' outgrows the rows it has laid out.
+            ListItemWork.Selected = False
 
             Me.ListView2.Items.Add(ListItemWork)
 

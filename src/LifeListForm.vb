@@ -273,8 +273,12 @@ Public Class LifeListForm
     ''' the current filter is on that check, the row may leave the view after the commit.
     ''' </summary>
     Private Sub TblBirdDataGridView_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles TblBirdDataGridView.CellContentClick
+        ' Mono's grid does not begin an edit of the row, so the row would leave a filtered view
+        ' while the grid still writes into it.
+        Dim rowView As DataRowView = CType(TblBirdDataGridView.CurrentRow.DataBoundItem, DataRowView)
+        rowView.BeginEdit()
         TblBirdDataGridView.EndEdit()
-        CType(TblBirdDataGridView.CurrentRow.DataBoundItem, DataRowView).EndEdit()
+        rowView.EndEdit()
         FillLifeList()
     End Sub
     ''' <summary>
@@ -347,9 +351,9 @@ Public Class LifeListForm
         HistoryForm.Dispose()
     End Sub
     Private Sub TblBirdDataGridView_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TblBirdDataGridView.SelectionChanged
-        ' Without a current row (no rows, or while the grid binds) there is nothing to read, so
-        ' the label is cleared instead.
-        If TblBirdDataGridView.CurrentRow Is Nothing Then
+        ' Without a current row (no rows, while the grid binds, or while Mono's grid removes it)
+        ' there is nothing to read, so the label is cleared instead.
+        If TblBirdDataGridView.CurrentRow Is Nothing OrElse TblBirdDataGridView.CurrentRow.Index >= DataView.Count Then
             Label4.Text = ""
             Exit Sub
         End If

@@ -122,15 +122,20 @@ Public Class EditSightedBirdTests
     End Sub
 
     <Fact>
-    Public Sub EverydayBirdsStopAtTwenty()
+    Public Sub EverydayBirdsAreAddedOneByOneUpToTwenty()
         Dim f As New EditEverydayBirdsForm
-        f.ListView1.Items.Add("スズメ(n/a)")
-        For i As Integer = 1 To 20
-            f.ListView2.Items.Add(i.ToString)
+        For i As Integer = 1 To 21
+            f.ListView1.Items.Add(i.ToString)
         Next
         f.Show()
-        f.ListView1.Items(0).Selected = True
+        For i As Integer = 0 To 19
+            f.ListView1.Items(i).Selected = True
+            f.AddButton.PerformClick()
+            f.ListView1.Items(i).Selected = False
+        Next
+        Assert.Equal(20, f.ListView2.Items.Count)
 
+        f.ListView1.Items(20).Selected = True
         Dim message As Form = Dialogs.Answer(Sub() f.AddButton.PerformClick(), DialogResult.OK)
         Assert.NotNull(message)
         Assert.Equal(20, f.ListView2.Items.Count)

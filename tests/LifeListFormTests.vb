@@ -16,8 +16,18 @@ Public Class LifeListFormTests
                            f.JP3TextBox.Text, f.US1TextBox.Text, f.US2TextBox.Text, f.US3TextBox.Text)
     End Function
 
+    ''' <summary>Clicks the check box of a cell, as the mouse does.</summary>
+    Private Shared Sub ClickCheck(ByVal f As LifeListForm, ByVal row As Integer, ByVal column As Integer)
+        f.TblBirdDataGridView.CurrentCell = f.TblBirdDataGridView.Rows(row).Cells(column)
+        f.TblBirdDataGridView.BeginEdit(False)
+        Dim cell = CType(f.TblBirdDataGridView.CurrentCell, IDataGridViewEditingCell)
+        cell.EditingCellFormattedValue = Not CBool(cell.EditingCellFormattedValue)
+        f.TblBirdDataGridView.NotifyCurrentCellDirty(True)
+        Dialogs.Raise(f.TblBirdDataGridView, "OnCellContentClick", New DataGridViewCellEventArgs(column, row))
+    End Sub
+
     <Fact>
-    Public Sub TickingACheckUpdatesTheTotalsAndEndSavesIt()
+    Public Sub TickingACheckUpdatesTheTotalsEndSavesItAndCancelRevertsIt()
         Dim db As New TestDatabase
         Dim main As MainForm = db.OpenMainForm()
 
@@ -27,17 +37,26 @@ Public Class LifeListFormTests
                            Dim f = CType(dialog, LifeListForm)
                            shown = Totals(f)
                            f.ShowAllToolStripMenuItem.PerformClick()
-                           f.TblBirdDataGridView.CurrentCell = f.TblBirdDataGridView.Rows(0).Cells(4)
-                           f.TblBirdDataGridView.BeginEdit(False)
-                           CType(f.TblBirdDataGridView.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = True
-                           f.TblBirdDataGridView.NotifyCurrentCellDirty(True)
-                           Dialogs.Raise(f.TblBirdDataGridView, "OnCellContentClick", New DataGridViewCellEventArgs(4, 0))
+                           ClickCheck(f, 0, 4)
                            shown &= " / " & Totals(f)
                            f.EndEditButton.PerformClick()
                        End Sub)
 
         Assert.Equal("2 1 0 1 0 0 2 1 0 / 2 1 1 1 0 1 2 1 0", shown)
         Assert.Equal(1, CInt(db.Execute("SELECT COUNT(*) FROM tblBird WHERE Check3 = 1")))
+
+        ' Unticking check 1 in the list of check 1 takes that one bird out of it.
+        Dialogs.Answer(Sub() main.LifeListToolStripButton.PerformClick(), DialogResult.Cancel, _
+                       Sub(dialog)
+                           Dim f = CType(dialog, LifeListForm)
+                           ClickCheck(f, 1, 2)
+                           shown = Totals(f) & " / " & f.TblBirdDataGridView.Rows.Count & " " & CStr(f.TblBirdDataGridView.Rows(0).Cells(1).Value)
+                           f.CancelEditButton.PerformClick()
+                       End Sub)
+
+        Assert.Equal("1 1 1 1 0 1 1 1 0 / 1 Mallard", shown)
+        Assert.False(main.BJDataSet.HasChanges)
+        Assert.True(main.BJDataSet.tblBird.FindByCommonID(3).Check1)
     End Sub
 
     <Fact>
