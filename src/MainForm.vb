@@ -42,6 +42,9 @@ Public Class MainForm
         Me.TblJournalDataGridView.Focus()
         Me.Validate()
         Me.TblJournalBindingSource.EndEdit()
+        ' Under Mono a new journal, once ended, is announced as added a second time: the grid
+        ' reads the journals again rather than show it twice.
+        Me.TblJournalBindingSource.ResetBindings(False)
     End Sub
 
     ''' <summary>
@@ -133,7 +136,8 @@ Public Class MainForm
     '別のデータベースファイルから探鳥地をインポート
     Private Sub ImportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportAppendToolStripMenuItem.Click, ImportReplaceToolStripMenuItem.Click, ImportMergeToolStripMenuItem.Click
         OpenFileDialog1.Filter = "データベース|*.mdb|全てのファイル|*.*"
-        EndJournalEdit()
+        ' The journals are stored first: the import accepts every change in the DataSet.
+        SaveJournals()
         If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then Exit Sub
 
         Dim importer As New NORDEREN.MdbSiteTableImporter(OpenFileDialog1.FileName, BJDataSet)

@@ -25,6 +25,7 @@ Public Class MainFormTests
         main.WeatherTextBox.Focus()
         main.WeatherTextBox.Text = "雨"
         main.NewJournalToolStripButton.PerformClick()
+        Assert.Equal(3, main.TblJournalDataGridView.Rows.Count)
         main.ParticipantsTextBox.Focus()
         main.ExitToolStripButton.PerformClick()
 
