@@ -111,11 +111,11 @@ Public Class EditSightedBird
       ' The relative file name resolves against the current directory. When the file is absent a
       ' fresh SaveData is used and the recent list stays empty.
       If File.Exists(filename) Then
-        Dim fs As New FileStream(filename, FileMode.Open)
-        'XMLファイルから読み込み、逆シリアル化する
-        mySaveData = CType(serializer.Deserialize(fs), SaveData)
+        Using fs As New FileStream(filename, FileMode.Open)
+          'XMLファイルから読み込み、逆シリアル化する
+          mySaveData = CType(serializer.Deserialize(fs), SaveData)
         '閉じる
-        fs.Close()
+        End Using
         ' The number of recent birds may have been set in the main window's options since.
         mySaveData.InitializeNumOfRecentBirds(My.Settings.numOfRecentBirds)
           FillRecentBirdListView()
@@ -306,6 +306,7 @@ Public Class EditSightedBird
       ' Returns the bird's CommonID, or -1 if nothing is selected or the dialog is cancelled.
       newSightingData.EndEdit()
       targetBirdRow.EndEdit()
+      dialog.Dispose()
 
       'CommonIDを返す
       Return birdCID
@@ -313,8 +314,10 @@ Public Class EditSightedBird
       ' キャンセルされた場合はDataSetへの追加をキャンセル
       newSightingData.RejectChanges()
       ' The sighting row is already in the table, so RejectChanges on the Added row removes it.
-      ' For the bird row, RejectChanges reverts all of its uncommitted changes.
-      targetBirdRow.RejectChanges()
+      ' The dialog wrote nothing to the bird row, so only an edit still open on it is cancelled;
+      ' changes confirmed by an earlier add stay.
+      targetBirdRow.CancelEdit()
+      dialog.Dispose()
 
       'Return -1として返す
       Return -1

@@ -82,8 +82,9 @@ Public Class SightedBirdClass
                 blnIsDateTimeSightedNull = True
             Else
                 ' Parse uses the current culture and throws FormatException on unreadable text,
-                ' leaving the stored date unchanged.
+                ' leaving the stored date and its null flag unchanged.
                 dtSightedDate = DateTime.Parse(Value)
+                blnIsDateTimeSightedNull = False
             End If
         End Set
     End Property
@@ -168,6 +169,7 @@ Public Class SightedBirdClass
                 blnIsFirstCheckDate1Null = True
             Else
                 dtFirstCheckDate1 = DateTime.Parse(Value)
+                blnIsFirstCheckDate1Null = False
             End If
         End Set
     End Property
@@ -184,6 +186,7 @@ Public Class SightedBirdClass
                 blnIsFirstCheckDate2Null = True
             Else
                 dtFirstCheckDate2 = DateTime.Parse(Value)
+                blnIsFirstCheckDate2Null = False
             End If
         End Set
     End Property
@@ -200,6 +203,7 @@ Public Class SightedBirdClass
                 blnIsFirstCheckDate3Null = True
             Else
                 dtFirstCheckDate3 = DateTime.Parse(Value)
+                blnIsFirstCheckDate3Null = False
             End If
         End Set
     End Property

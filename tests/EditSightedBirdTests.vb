@@ -71,6 +71,31 @@ Public Class EditSightedBirdTests
     End Sub
 
     <Fact>
+    Public Sub CancellingAnAddKeepsTheChecksConfirmedInAnEarlierOne()
+        Dim db As New TestDatabase
+        Dim main As MainForm = db.OpenMainForm()
+        Dim f As EditSightedBird = OpenSightings(main)
+        f.TblBirdDataGridView.CurrentCell = f.TblBirdDataGridView.Rows(1).Cells(0)
+        Dialogs.Answer(Sub() f.AddBirdButton.PerformClick(), DialogResult.OK, _
+                       Sub(dialog) CType(dialog, AddBirdForm).CheckBox2.Checked = True)
+        Dialogs.Answer(Sub() f.AddBirdButton.PerformClick(), DialogResult.Cancel)
+
+        Assert.True(main.BJDataSet.tblBird.FindByCommonID(2).Check2)
+        Assert.Equal(1, f.ListView1.Items.Count)
+    End Sub
+
+    <Fact>
+    Public Sub ADateSetAfterAnEmptyOneIsKept()
+        Dim sighted As New SightedBirdClass
+        sighted.SightedDateString = ""
+        sighted.SightedDateString = "2026/12/01"
+        sighted.FirstCheckDate1String = ""
+        sighted.FirstCheckDate1String = "2026/12/01"
+        Assert.Equal(New Date(2026, 12, 1).ToString, sighted.SightedDateString)
+        Assert.False(sighted.IsFirstCheckDate1Null)
+    End Sub
+
+    <Fact>
     Public Sub AddBirdFormRefusesWrongCountsAndDates()
         Dim db As New TestDatabase
         Dim main As MainForm = db.OpenMainForm()
