@@ -140,7 +140,13 @@ Public Class MainForm
         SaveJournals()
         If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then Exit Sub
 
-        Dim importer As New NORDEREN.MdbSiteTableImporter(OpenFileDialog1.FileName, BJDataSet)
+        Dim importer As NORDEREN.MdbSiteTableImporter
+        Try
+            importer = New NORDEREN.MdbSiteTableImporter(OpenFileDialog1.FileName, BJDataSet)
+        Catch ex As Exception
+            ' The importer has shown why the file could not be read; nothing is imported.
+            Exit Sub
+        End Try
         If sender Is ImportAppendToolStripMenuItem Then
             importer.ImportAppend()
         ElseIf sender Is ImportReplaceToolStripMenuItem Then

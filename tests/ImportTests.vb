@@ -49,4 +49,17 @@ Public Class ImportTests
         Assert.False(main.BJDataSet.HasChanges)
     End Sub
 
+    <Fact>
+    Public Sub ASourceTableThatFailsToLoadStopsTheImport()
+        Dim db As New TestDatabase
+        ' 3000000000 does not fit SiteID's Int32, so the table loads only partly.
+        Dim source As String = db.MakeSiteFile("INSERT INTO tblSite (SiteID, SiteName) VALUES (1, '葛西臨海公園 東'), (3000000000, '三番瀬')")
+        Dim main As MainForm = db.OpenMainForm()
+
+        Dim message As Form = Dialogs.Answer(Sub() Assert.ThrowsAny(Of Exception)(Function() New NORDEREN.MdbSiteTableImporter(source, main.BJDataSet)), DialogResult.OK)
+
+        Assert.Equal("MdbSiteTableImporter:InitializeSourceDataset", message.Text)
+        Assert.Equal("1:葛西臨海公園, 2:谷津干潟", Sites(main.BJDataSet))
+    End Sub
+
 End Class

@@ -57,7 +57,9 @@ Public Class MdbSiteTableImporter
 				adapter.Fill(sourceDataset, CStr(tableName))
 			Next
 		Catch ex As Exception
-			Console.WriteLine(ex.Message)
+			' A table that fails to load would leave the snapshot partial: the import stops here.
+			MessageBox.Show(ex.Message, "MdbSiteTableImporter:InitializeSourceDataset")
+			Throw
 		Finally
 			conn.Close()
 		End Try
