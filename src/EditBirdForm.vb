@@ -238,12 +238,14 @@ Public Class EditBirdForm
                     ' clears the picture. The picture is also cleared when the file cannot be
                     ' opened or decoded.
                     fileName = Directory.GetFiles(currentPath, fileName & ".*")(0)
-                    Dim fs As FileStream
-                    fs = New FileStream(fileName, _
+                    ' The picture is a copy, since an image from FromStream needs its stream
+                    ' open; the file is closed even when decoding fails.
+                    Using fs As New FileStream(fileName, _
                                     FileMode.Open, _
-                                    FileAccess.Read)
-                    CtlPictureBox.Image = System.Drawing.Image.FromStream(fs)
-                    fs.Close()
+                                    FileAccess.Read), _
+                          photo As System.Drawing.Image = System.Drawing.Image.FromStream(fs)
+                        CtlPictureBox.Image = New Bitmap(photo)
+                    End Using
 
                 Catch ex As Exception
                     '例外が発生したときは、画像表示を消す

@@ -32,6 +32,8 @@ Public Class EditSightingTableForm
             End If
         Else
             System.Windows.Forms.MessageBox.Show(Me, "検証エラーが発生しました。", "保存", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Warning)
+            ' The form stays open, so that the value can be corrected.
+            Exit Sub
         End If
 
         Me.Close()

@@ -307,6 +307,7 @@ Public Class LifeListForm
         sightRows = BJDataSet.tblSighting.Select("BirdID = '" & CommonID & "'")
         If sightRows.Length = 0 Then
             MessageBox.Show(drv("JPName") & " (" & drv("USName") & ")に確認記録はありません")
+            HistoryForm.Dispose()
             Exit Sub
         End If
         Dim row As DataRow
