@@ -112,6 +112,9 @@ Public Class EditBirdFormTests
         End Using
 
         f.TabControl1.SelectedIndex = 1
+        ' Mono's file dialog can deadlock when it closes while it makes thumbnails, so it opens
+        ' in a folder that holds no image.
+        f.OpenFileDialog1.InitialDirectory = Application.StartupPath
         Dialogs.Answer(Sub() f.EditButton2.PerformClick(), DialogResult.OK, Dialogs.ChooseFile(photo))
         Dim copied As String = Path.Combine(Application.StartupPath, "birdimages", "1_002_スズメ_n-a.bmp")
         Assert.True(File.Exists(copied))
