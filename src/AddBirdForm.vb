@@ -116,7 +116,6 @@ Public Class AddBirdForm
     ''' still returned.
     ''' </summary>
     Public Function RetrieveSightingData() As DataRow
-        Dim strMessage As String = ""
         Try
             If HowManyTextBox.Text = "" Then
                 rowSighting("HowMany") = DBNull.Value
@@ -144,7 +143,6 @@ Public Class AddBirdForm
     End Function
 
     Public Function RetrieveBirdData() As DataRow
-        Dim birdID As Integer = CInt(rowSighting("BirdID"))
         rowBird("Check1") = CheckBox1.Checked
         rowBird("Check2") = CheckBox2.Checked
         rowBird("Check3") = CheckBox3.Checked

@@ -431,10 +431,6 @@ AFTER_LOADING_IMAGE:
             ' CommonID must convert to Integer. Otherwise the catch returns 0.
             CommonID = rowView("CommonID")
 
-            ' HistoryFormのインスタンスを作成します。
-            Dim f As New HistoryForm()
-            f.Text = "鳥の確認履歴"
-
             ''tblSightingテーブルの行を取り出す
             Dim sightingRows() As DataRow = _
                 BJDataSet.tblSighting.Select( _

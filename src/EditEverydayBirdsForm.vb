@@ -26,7 +26,7 @@ Public Class EditEverydayBirdsForm
     Private Sub AddButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddButton.Click, ListView1.DoubleClick
 
 
-        Dim ListItem As New ListViewItem
+        Dim ListItem As ListViewItem
 
         For Each ListItem In Me.ListView1.SelectedItems
 
@@ -37,7 +37,7 @@ Public Class EditEverydayBirdsForm
                 Exit Sub
             End If
 
-            Dim ListItemWork As New ListViewItem
+            Dim ListItemWork As ListViewItem
 
             ' A ListViewItem can belong to only one ListView, so a copy is added; adding the
             ' original would fail while it is still in ListView1.

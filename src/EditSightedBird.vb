@@ -133,8 +133,7 @@ Public Class EditSightedBird
       USRadioButton.Checked = True
     End If
 
-    Dim text As String = "確認種記録の編集 - " & JournalID.ToString & " " & curSiteName
-    Me.Text = text
+    Me.Text = "確認種記録の編集 - " & JournalID.ToString & " " & curSiteName
 
     '鳥のアイコン（絵はまだないので空白の画像）
     speciesClassification = New SpeciesClassification(BJDataSet)
@@ -800,7 +799,7 @@ Public Class EditSightedBird
 
 #Region "最近見た鳥から追加"
   Private Sub AddRecentBirdsButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddRecentBirdsButton.Click, RecentBirdsListView.DoubleClick
-    Dim newIV As New ListViewItem
+    Dim newIV As ListViewItem
     Dim commonI, name, sDateTime As String
     If BJDataSet.tblJournal.FindByJournalID(JournalID)("Date") IsNot DBNull.Value Then
       sDateTime = BJDataSet.tblJournal.FindByJournalID(JournalID)("Date")

@@ -368,14 +368,11 @@ Public Class LifeListForm
     Private Function GetHistoryCount() As Integer
         Dim drv As DataRowView
         Dim CommonID As Integer
-        Dim HistoryForm As HistoryForm
         Dim sightRows As DataRow()
 
         Try
             drv = DataView.Item(TblBirdDataGridView.CurrentRow.Index)
             CommonID = CType(drv("CommonID"), Integer)
-            HistoryForm = New HistoryForm
-            HistoryForm.Text = "鳥の確認履歴"
             TblBirdDataGridView.Focus()
             Try
                 sightRows = BJDataSet.tblSighting.Select("BirdID = '" & CommonID & "'")
@@ -439,7 +436,6 @@ Public Class LifeListForm
     ''' exported, not the whole table.
     ''' </summary>
     Private Sub ExportToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportLifelistToolStripButton.Click
-        Dim fileName As String
         Dim outFile As Integer = FreeFile()
         Dim colmax As Integer
         Dim Row As DataGridViewRow
@@ -453,7 +449,6 @@ Public Class LifeListForm
             .InitialDirectory = ""                  'カレントディレクトリ
 
             If .ShowDialog() = DialogResult.OK Then
-                fileName = .FileName
                 ' OpenMode.Output replaces any existing file with that name.
                 FileOpen(outFile, .FileName, OpenMode.Output)
                 colmax = TblBirdDataGridView.Columns.Count

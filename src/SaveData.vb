@@ -44,7 +44,6 @@ Public Class SaveData
 
     '毎日の鳥用のデータ追加
     Public Sub AddEverydayBirds(ByVal BirdID As Integer, ByVal BirdName As String)
-        Dim num As Integer = m_EverydayBirds.Count        'インデックスの最大数取得
         Dim b As New BirdData
         b.BirdID = BirdID
         b.BirdName = BirdName
