@@ -244,13 +244,13 @@ Public Class EditSightedBird
         Dim targetSightingID As Integer
         ' Tag holds the SightingID put there by FillListView.
         targetSightingID = item.Tag
-        Dim targetSightigRow As BJDataSet.tblSightingRow
-        targetSightigRow = BJDataSet.tblSighting.FindBySightingID(targetSightingID)
+        Dim targetSightingRow As BJDataSet.tblSightingRow
+        targetSightingRow = BJDataSet.tblSighting.FindBySightingID(targetSightingID)
 
 
         'データに対する作業
-        targetSightigRow.Delete()
-        targetSightigRow.EndEdit()
+        targetSightingRow.Delete()
+        targetSightingRow.EndEdit()
 
         'ビューの更新（バインディングソースにデータを反映させる）
         ListView1.Items.Remove(item)
@@ -463,7 +463,7 @@ Public Class EditSightedBird
     ListView1.SmallImageList = If(My.Settings.ShowBirdPicture, BirdImageList, Nothing)
 
     Dim BirdName As String
-    Dim Names As String
+    Dim howMany As String
 
     Dim criteria As String
 
@@ -506,12 +506,12 @@ Public Class EditSightedBird
       item.Text = BirdName
       If rowData("HowMany") Is DBNull.Value Then
         ' A null HowMany gives an empty count cell.
-        Names = Nothing
+        howMany = Nothing
       Else
-        Names = rowData("HowMany")
+        howMany = rowData("HowMany")
       End If
 
-      item.SubItems.Add(Names)
+      item.SubItems.Add(howMany)
       item.Tag = rowData("SightingID")
       If My.Settings.ShowBirdPicture Then
         item.ImageIndex = speciesClassification.GetBirdImageIndex(sightingBirdCID, BirdImageList)
@@ -598,15 +598,15 @@ Public Class EditSightedBird
         RecentBirdsListView.Items.Clear()
 
 
-        For Each user As SaveData.BirdData In mySaveData.GetRecentBirds
+        For Each bird As SaveData.BirdData In mySaveData.GetRecentBirds
             ' Nothing compares as the type's default, so entries with a default BirdID are
             ' skipped.
-            If user.BirdID <> Nothing Then
+            If bird.BirdID <> Nothing Then
 
                 Dim item As New ListViewItem
 
-                item.Text = user.BirdName
-                item.Tag = user.BirdID
+                item.Text = bird.BirdName
+                item.Tag = bird.BirdID
                 RecentBirdsListView.Items.Add(item)
 
             End If
@@ -800,7 +800,7 @@ Public Class EditSightedBird
 #Region "最近見た鳥から追加"
   Private Sub AddRecentBirdsButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddRecentBirdsButton.Click, RecentBirdsListView.DoubleClick
     Dim newIV As ListViewItem
-    Dim commonI, name, sDateTime As String
+    Dim commonID, name, sDateTime As String
     If BJDataSet.tblJournal.FindByJournalID(JournalID)("Date") IsNot DBNull.Value Then
       sDateTime = BJDataSet.tblJournal.FindByJournalID(JournalID)("Date")
     Else
@@ -813,24 +813,24 @@ Public Class EditSightedBird
     For Each newIV In RecentBirdsListView.SelectedItems
 
       'CommonID,和名の取得
-      commonI = newIV.Tag
-      name = BJDataSet.tblBird.FindByCommonID(commonI)("JPName")
+      commonID = newIV.Tag
+      name = BJDataSet.tblBird.FindByCommonID(commonID)("JPName")
 
       '確認種への追加
-      Me.AddSighting(JournalID.ToString, commonI, "1", sDateTime, "")
+      Me.AddSighting(JournalID.ToString, commonID, "1", sDateTime, "")
 
       'チェック１への追加
-      If BJDataSet.tblBird.FindByCommonID(commonI)("Check1") = False Then
+      If BJDataSet.tblBird.FindByCommonID(commonID)("Check1") = False Then
         Dim r As DialogResult = MessageBox.Show( _
         name & "はチェック１に登録されていません。登録しますか？", "ライフリスト登録の確認", _
         MessageBoxButtons.YesNo)
         If r = DialogResult.Yes Then
-          BJDataSet.tblBird.FindByCommonID(commonI)("Check1") = True
+          BJDataSet.tblBird.FindByCommonID(commonID)("Check1") = True
           ' An empty date also equals Nothing, so FirstCheckDate1 is set only when the journal has
           ' a date.
           If Not (sDateTime = Nothing) Then
 
-            BJDataSet.tblBird.FindByCommonID(commonI)("FirstCheckDate1") = CType(sDateTime, Date)
+            BJDataSet.tblBird.FindByCommonID(commonID)("FirstCheckDate1") = CType(sDateTime, Date)
           End If
         End If
       End If
@@ -862,7 +862,7 @@ Public Class EditSightedBird
     End If
 
     '繰り返し追加
-    For Each user As SaveData.BirdData In mySaveData.GetEverydayBirds
+    For Each bird As SaveData.BirdData In mySaveData.GetEverydayBirds
       Dim sDateTime As String
 
       '日付の設定
@@ -875,21 +875,21 @@ Public Class EditSightedBird
       '確認種への追加
       If sDateTime = "" Then
         ' Passing Nothing stores DBNull as the date in AddSightingToDataRowView.
-        Me.AddSighting(JournalID.ToString, user.BirdID, "1", Nothing, "")
+        Me.AddSighting(JournalID.ToString, bird.BirdID, "1", Nothing, "")
       Else
-        Me.AddSighting(JournalID.ToString, user.BirdID, "1", sDateTime, "")
+        Me.AddSighting(JournalID.ToString, bird.BirdID, "1", sDateTime, "")
       End If
 
 
       'チェック１への追加
-      If BJDataSet.tblBird.FindByCommonID(user.BirdID)("Check1") = False Then
+      If BJDataSet.tblBird.FindByCommonID(bird.BirdID)("Check1") = False Then
         Dim r As DialogResult = MessageBox.Show( _
-        user.BirdName & "はチェック１に登録されていません。登録しますか？", "ライフリスト登録の確認", _
+        bird.BirdName & "はチェック１に登録されていません。登録しますか？", "ライフリスト登録の確認", _
         MessageBoxButtons.YesNo)
         If r = DialogResult.Yes Then
-          BJDataSet.tblBird.FindByCommonID(user.BirdID)("Check1") = True
+          BJDataSet.tblBird.FindByCommonID(bird.BirdID)("Check1") = True
           If Not (sDateTime = "") Then
-            BJDataSet.tblBird.FindByCommonID(user.BirdID)("FirstCheckDate1") = CType(sDateTime, Date)
+            BJDataSet.tblBird.FindByCommonID(bird.BirdID)("FirstCheckDate1") = CType(sDateTime, Date)
           End If
         End If
       End If
