@@ -764,10 +764,10 @@ Public Class EditSightedBird
             & "%' OR Yomi LIKE '" & InputName & "%'"
       End If
 
-    ElseIf Asc(e.KeyChar) = 8 Then
+    ElseIf Asc(e.KeyChar) = Keys.Back Then
       'backspace
       ClearButton_Click(sender, e)
-    ElseIf Asc(e.KeyChar) = 13 Then
+    ElseIf Asc(e.KeyChar) = Keys.Enter Then
       'enter
       AddBirdButton_Click(sender, e)
     Else

@@ -5,14 +5,14 @@
 Public Class LifeListForm
     Private InputName As String
 
-    Private JPName = New DataGridViewTextBoxColumn
-    Private USName = New DataGridViewTextBoxColumn
-    Private Check1 = New DataGridViewCheckBoxColumn
-    Private Check2 = New DataGridViewCheckBoxColumn
-    Private Check3 = New DataGridViewCheckBoxColumn
-    Private DataView = New DataView
-    Private BJDataSet = New BJDataSet
-    Private TblBirdBindingSource = New BindingSource
+    Private JPName As New DataGridViewTextBoxColumn
+    Private USName As New DataGridViewTextBoxColumn
+    Private Check1 As New DataGridViewCheckBoxColumn
+    Private Check2 As New DataGridViewCheckBoxColumn
+    Private Check3 As New DataGridViewCheckBoxColumn
+    Private DataView As New DataView
+    Private BJDataSet As New BJDataSet
+    Private TblBirdBindingSource As New BindingSource
     ''' <summary>
     ''' The order matters. The view gets its table before the grid binds to it. The totals are
     ''' filled next. Check 1 is marked before the "both countries" handler runs, so the first list
@@ -20,7 +20,7 @@ Public Class LifeListForm
     ''' </summary>
     Public Sub InitializeLifeListForm()
         '　それぞれの鳥類が確認されている回数を初期化する
-        AddHandler CType(DataView, Global.System.Data.DataView).ListChanged, AddressOf DataView_ListChanged
+        AddHandler DataView.ListChanged, AddressOf DataView_ListChanged
         TblBirdBindingSource.DataSource = DataView
         With DataView
             .Table = BJDataSet.tblBird
@@ -174,7 +174,7 @@ Public Class LifeListForm
                 '両方に表示している場合は、英名（前方一致）とよみの前方一致
                 DataView.RowFilter = "USName LIKE '" & InputName & "%' OR Yomi LIKE '" & InputName & "%'"
             End If
-        ElseIf Asc(e.KeyChar) = 8 Then
+        ElseIf Asc(e.KeyChar) = Keys.Back Then
             'バックスペースキー　InputNameを初期化
             InputName = ""
             DataView.RowFilter = ""
