@@ -133,7 +133,7 @@ Public Class LifeListForm
     ''' whatever check is selected. Backspace clears the whole prefix, not one letter, and restores
     ''' the menu filters.
     ''' </summary>
-    Private Sub EditBirdForm_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
+    Private Sub LifeListForm_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
         If e.KeyChar = "a" Or _
            e.KeyChar = "b" Or _
            e.KeyChar = "c" Or _
